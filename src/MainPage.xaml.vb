@@ -16,7 +16,7 @@ Partial Public Class MainPage
 
     Private Sub RadGridView_MouseLeftButtonDown(sender As Object, e As System.Windows.Input.MouseButtonEventArgs)
         ' The cast holds because ItemsSource yields only Customer objects.
-        MessageBox.Show(String.Format("Current item is {0}", IIf(Me.RadGridView1.CurrentItem Is Nothing, "Nothing", CType(Me.RadGridView1.CurrentItem, Customer).CustomerID)))
+        MessageBox.Show(String.Format("Current item is {0}", If(Me.RadGridView1.CurrentItem Is Nothing, "Nothing", CType(Me.RadGridView1.CurrentItem, Customer).CustomerID)))
     End Sub
 
 End Class
